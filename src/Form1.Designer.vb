@@ -735,6 +735,7 @@ Partial Class Form1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.DarkSlateGray
+        Me.CancelButton = Me.Button4
         Me.ClientSize = New System.Drawing.Size(672, 519)
         Me.Controls.Add(Me.Label29)
         Me.Controls.Add(Me.Label28)

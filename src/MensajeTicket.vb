@@ -1,0 +1,3 @@
+Public Class MensajeTicket
+    Inherits System.Windows.Forms.Form
+End Class
