@@ -123,7 +123,7 @@ Public Class Form1
     ''' and bytes that arrive between the read and the discard are lost.
     ''' </summary>
     Private Sub tmrTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrTimer.Tick
-        strBufferin = spPuertos.ReadExisting()
+        If spPuertos.BytesToRead > 0 Then strBufferin = spPuertos.ReadExisting()
         If strBufferin <> "" Then
             txtBuffetIN.Text = strBufferin
             strBufferin = ""
