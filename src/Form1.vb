@@ -43,11 +43,12 @@ Public Class Form1
         Next
         If cboPuertos.Items.Count > 0 Then                                         'si sencontro balanzas conectadas invoca a la primera que ubico
             cboPuertos.Text = cboPuertos.Items(0)
+            btnConectar.Enabled = True
         Else
             MessageBox.Show("Ninguna balanza Encontrada")                          'sino mostrar mensaje mediante este metodo
-            ' Only Load turns this button back on, so a later scan that finds ports leaves it
-            ' disabled.
-            btnConectar.Enabled = False                                            'hacer que el boton sea inactivo
+            ' A later scan that finds ports turns this button back on; while connected it stays on
+            ' so that the port can still be closed.
+            btnConectar.Enabled = spPuertos.IsOpen                                 'hacer que el boton sea inactivo si no hay puerto abierto
             cboPuertos.Items.Clear()
             cboPuertos.Text = "     "                                              'y borra los items que hallan quedado guardados
         End If
@@ -59,8 +60,14 @@ Public Class Form1
         ' "Conectar" and "Desconectar".
         If btnConectar.Text = "Conectar" Then
             ' The name comes from the combo text, which may be typed by hand as well as picked
-            ' from the list.
-            spPuertos.PortName = cboPuertos.Text                                          'el puerto que va a conectar toma el nombre de la lista desplegable
+            ' from the list, so the form switches to connected only once the port has opened.
+            Try
+                spPuertos.PortName = cboPuertos.Text                                      'el puerto que va a conectar toma el nombre de la lista desplegable
+                spPuertos.Open()                                                          'para manejar el puerto 1
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
+            End Try
             btnConectar.Text = "Desconectar"
             btnConectar.Enabled = True
             btnEnviarRazon.Enabled = True
@@ -83,7 +90,6 @@ Public Class Form1
             txtlabel.Enabled = True
 
             tmrTimer.Enabled = True
-            spPuertos.Open()                                                              'para manejar el puerto 1
         ElseIf btnConectar.Text = "Desconectar" Then
             btnConectar.Text = "Conectar"
             btnEnviarRazon.Enabled = False
@@ -200,43 +206,43 @@ Public Class Form1
     ''' <summary>
     ''' Five values go out back to back with no separator, so only their lengths mark where each
     ''' ends: 4 for the year, then 2 each for month, day, hour and minute, 12 characters after "%".
-    ''' A month typed as 7 sends one character fewer than 07.
+    ''' Each is padded with leading zeros, so a month typed as 7 goes out as 07.
     ''' </summary>
     Private Sub BtnEnviarFecha_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEnviarFecha.Click
         tmrProgreso.Start()
         spPuertos.DiscardOutBuffer()
         spPuertos.Write("%")
-        strBufferOut = txtAno.Text
+        strBufferOut = txtAno.Text.PadLeft(4, "0"c)
 
         spPuertos.Write(strBufferOut)
 
-        strBufferOut = txtMes.Text
+        strBufferOut = txtMes.Text.PadLeft(2, "0"c)
 
         spPuertos.Write(strBufferOut)
 
-        strBufferOut = txtDia.Text
+        strBufferOut = txtDia.Text.PadLeft(2, "0"c)
 
         spPuertos.Write(strBufferOut)
 
-        strBufferOut = TXTHORA.Text
+        strBufferOut = TXTHORA.Text.PadLeft(2, "0"c)
 
         spPuertos.Write(strBufferOut)
 
-        strBufferOut = TXTMINUTO.Text
+        strBufferOut = TXTMINUTO.Text.PadLeft(2, "0"c)
 
         spPuertos.Write(strBufferOut)
 
     End Sub
     ''' <summary>
-    ''' The product number (up to 3 digits) runs straight into the name (up to 15 characters), so 7
-    ''' typed without its zeros puts the name two characters earlier than 007 would.
+    ''' The product number (3 digits, padded with leading zeros, so 7 goes out as 007) runs straight
+    ''' into the name (up to 15 characters).
     ''' </summary>
     Private Sub BtnEnviarPLU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEnviarPLU.Click
         tmrProgreso.Start()
         spPuertos.DiscardOutBuffer()
         spPuertos.Write("_")
 
-        strBufferOut = txtpluNo.Text
+        strBufferOut = txtpluNo.Text.PadLeft(3, "0"c)
         spPuertos.Write(strBufferOut)
 
         strBufferOut = txtPluName1.Text

@@ -96,6 +96,26 @@ Public Class Form1Tests
         Next
     End Sub
 
+    ''' <summary>Runs the action, closes the message box it shows and hands back the box's text.</summary>
+    Private Shared Function Answered(ByVal action As Action) As String
+        Dim message As String = Nothing
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot Form1).ToArray()
+                                        message = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+                                        box.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            action()
+            Scale.WaitUntil(Function() message IsNot Nothing)
+        Finally
+            closer.Stop()
+        End Try
+        Return message
+    End Function
+
     <Fact>
     Public Sub StartOpensForm1WithOnlyConectarEnabled()
         Dim seen As Form1 = Nothing
@@ -115,7 +135,9 @@ Public Class Form1Tests
     <Fact>
     Public Sub BuscarBasculasListsThePortsAndPicksTheFirst()
         Using form As Form1 = Shown()
+            form.btnConectar.Enabled = False
             form.btnDeterminarConexion.PerformClick()
+            Assert.True(form.btnConectar.Enabled)
             Assert.Contains(Scale.Port, form.cboPuertos.Items.Cast(Of String)())
             Assert.Equal(form.cboPuertos.Items(0), form.cboPuertos.Text)
         End Using
@@ -123,6 +145,13 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ConectarOpensThePortAndDesconectarClosesIt()
+        Using form As Form1 = Shown()
+            form.cboPuertos.Text = "/dev/ttyNONE"
+            Assert.Contains("No such file", Answered(AddressOf form.btnConectar.PerformClick))
+            Assert.Equal("Conectar", form.btnConectar.Text)
+            Assert.False(form.spPuertos.IsOpen OrElse form.tmrTimer.Enabled)
+            Assert.All(Inputs(form), Sub(c) Assert.False(c.Enabled))
+        End Using
         Using form As Form1 = Connected()
             Assert.Equal("Desconectar", form.btnConectar.Text)
             Assert.True(form.spPuertos.IsOpen AndAlso form.tmrTimer.Enabled)
@@ -140,12 +169,12 @@ Public Class Form1Tests
             form.txtRazonSocial.Text = "TIENDA"
             form.txtMensajeInferior.Text = "GRACIAS"
             form.txtMedio.Text = "REFRIGERAR"
-            form.txtAno.Text = "2026" : form.txtMes.Text = "12" : form.txtDia.Text = "15"
-            form.TXTHORA.Text = "09" : form.TXTMINUTO.Text = "30"
-            form.txtpluNo.Text = "007" : form.txtPluName1.Text = "QUESO"
+            form.txtAno.Text = "2026" : form.txtMes.Text = "7" : form.txtDia.Text = "15"
+            form.TXTHORA.Text = "9" : form.TXTMINUTO.Text = "30"
+            form.txtpluNo.Text = "7" : form.txtPluName1.Text = "QUESO"
             form.txtlabel.Text = "3"
             Dim sends = {(form.btnEnviarRazon, "@TIENDA"), (form.BtnEnviarMensaje, "$GRACIAS"),
-                         (form.btnMedio, "!REFRIGERAR"), (form.BtnEnviarFecha, "%202612150930"),
+                         (form.btnMedio, "!REFRIGERAR"), (form.BtnEnviarFecha, "%202607150930"),
                          (form.BtnEnviarPLU, "_007QUESO"), (form.btnLabels, "*3")}
             For Each send In sends
                 send.Item1.PerformClick()
@@ -165,23 +194,12 @@ Public Class Form1Tests
     <Fact>
     Public Sub TheBarsLastStepConfirmsAndClearsTheInputs()
         Using form As Form1 = Connected()
-            Dim message As String = Nothing
-            Dim closer As New Timer With {.Interval = 50}
-            AddHandler closer.Tick, Sub()
-                                        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot Form1).ToArray()
-                                            message = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
-                                            box.Close()
-                                        Next
-                                    End Sub
-            closer.Start()
             form.txtRazonSocial.Text = "TIENDA"
             form.btnEnviarRazon.PerformClick()
             scale.Take(7)
             form.txtBuffetIN.Text = "LISTO"
-            form.BarraEnvio.Value = form.BarraEnvio.Maximum
-            Scale.WaitUntil(Function() message IsNot Nothing AndAlso form.txtRazonSocial.Text = "")
-            closer.Stop()
-            Assert.Equal("Envio de Datos Exitosa", message)
+            Assert.Equal("Envio de Datos Exitosa", Answered(Sub() form.BarraEnvio.Value = form.BarraEnvio.Maximum))
+            Scale.WaitUntil(Function() form.txtRazonSocial.Text = "")
             Assert.Equal("", form.txtBuffetIN.Text)
         End Using
     End Sub
