@@ -88,6 +88,12 @@ Public Class Form1Tests
         Return form
     End Function
 
+    Private Shared Sub AssertDisconnected(ByVal form As Form1)
+        Assert.Equal("Conectar", form.btnConectar.Text)
+        Assert.False(form.spPuertos.IsOpen OrElse form.tmrTimer.Enabled)
+        Assert.All(Inputs(form), Sub(c) Assert.False(c.Enabled))
+    End Sub
+
     ''' <summary>Types as the keyboard does: one WM_CHAR message for each character.</summary>
     Private Shared Sub Type(ByVal box As TextBox, ByVal text As String)
         Dim wndProc = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -148,18 +154,14 @@ Public Class Form1Tests
         Using form As Form1 = Shown()
             form.cboPuertos.Text = "/dev/ttyNONE"
             Assert.Contains("No such file", Answered(AddressOf form.btnConectar.PerformClick))
-            Assert.Equal("Conectar", form.btnConectar.Text)
-            Assert.False(form.spPuertos.IsOpen OrElse form.tmrTimer.Enabled)
-            Assert.All(Inputs(form), Sub(c) Assert.False(c.Enabled))
+            AssertDisconnected(form)
         End Using
         Using form As Form1 = Connected()
             Assert.Equal("Desconectar", form.btnConectar.Text)
             Assert.True(form.spPuertos.IsOpen AndAlso form.tmrTimer.Enabled)
             Assert.All(Inputs(form), Sub(c) Assert.True(c.Enabled))
             form.btnConectar.PerformClick()
-            Assert.Equal("Conectar", form.btnConectar.Text)
-            Assert.False(form.spPuertos.IsOpen OrElse form.tmrTimer.Enabled)
-            Assert.All(Inputs(form), Sub(c) Assert.False(c.Enabled))
+            AssertDisconnected(form)
         End Using
     End Sub
 
