@@ -261,7 +261,7 @@ Public Class Form1
         spPuertos.Write(strBufferOut)
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLabels.Click
+    Private Sub btnLabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLabels.Click
         tmrProgreso.Start()
         spPuertos.DiscardOutBuffer()
         spPuertos.Write("*")
