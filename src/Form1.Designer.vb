@@ -49,7 +49,7 @@ Partial Class Form1
         Me.txtPluName1 = New System.Windows.Forms.TextBox()
         Me.BtnEnviarPLU = New System.Windows.Forms.Button()
         Me.Label7 = New System.Windows.Forms.Label()
-        Me.txtBuffetIN = New System.Windows.Forms.TextBox()
+        Me.txtBufferIn = New System.Windows.Forms.TextBox()
         Me.txtpluNo = New System.Windows.Forms.TextBox()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.TXTHORA = New System.Windows.Forms.TextBox()
@@ -318,12 +318,12 @@ Partial Class Form1
         Me.Label7.TabIndex = 40
         Me.Label7.Text = "Nombre de PLU"
         '
-        'txtBuffetIN
+        'txtBufferIn
         '
-        Me.txtBuffetIN.Location = New System.Drawing.Point(494, 32)
-        Me.txtBuffetIN.Name = "txtBuffetIN"
-        Me.txtBuffetIN.Size = New System.Drawing.Size(40, 20)
-        Me.txtBuffetIN.TabIndex = 39
+        Me.txtBufferIn.Location = New System.Drawing.Point(494, 32)
+        Me.txtBufferIn.Name = "txtBufferIn"
+        Me.txtBufferIn.Size = New System.Drawing.Size(40, 20)
+        Me.txtBufferIn.TabIndex = 39
         '
         'txtpluNo
         '
@@ -769,7 +769,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.txtpluNo)
         Me.Controls.Add(Me.Label7)
-        Me.Controls.Add(Me.txtBuffetIN)
+        Me.Controls.Add(Me.txtBufferIn)
         Me.Controls.Add(Me.BtnEnviarPLU)
         Me.Controls.Add(Me.txtPluName1)
         Me.Controls.Add(Me.BtnEnviarMensaje)
@@ -827,7 +827,7 @@ Partial Class Form1
     Friend WithEvents txtPluName1 As System.Windows.Forms.TextBox
     Friend WithEvents BtnEnviarPLU As System.Windows.Forms.Button
     Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents txtBuffetIN As System.Windows.Forms.TextBox
+    Friend WithEvents txtBufferIn As System.Windows.Forms.TextBox
     Friend WithEvents txtpluNo As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents TXTHORA As System.Windows.Forms.TextBox

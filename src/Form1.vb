@@ -131,7 +131,7 @@ Public Class Form1
     Private Sub tmrTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrTimer.Tick
         If spPuertos.BytesToRead > 0 Then strBufferin = spPuertos.ReadExisting()
         If strBufferin <> "" Then
-            txtBuffetIN.Text = strBufferin
+            txtBufferIn.Text = strBufferin
             strBufferin = ""
             spPuertos.DiscardInBuffer()
         End If
@@ -154,7 +154,7 @@ Public Class Form1
         MensajeTicket.Show()
     End Sub
 
-    Private Sub txtBuffetIN_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtBufferIn_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
@@ -315,7 +315,7 @@ Public Class Form1
             txtpluNo.Text = ""
             txtPluName1.Text = ""
             txtlabel.Text = ""
-            txtBuffetIN.Text = ""
+            txtBufferIn.Text = ""
             BarraEnvio.Value = 0
 
         End If

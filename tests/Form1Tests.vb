@@ -189,7 +189,7 @@ Public Class Form1Tests
     Public Sub TheScalesStateShowsOnTheNextTick()
         Using form As Form1 = Connected()
             scale.Send("LISTO")
-            Scale.WaitUntil(Function() form.txtBuffetIN.Text = "LISTO")
+            Scale.WaitUntil(Function() form.txtBufferIn.Text = "LISTO")
         End Using
     End Sub
 
@@ -199,10 +199,10 @@ Public Class Form1Tests
             form.txtRazonSocial.Text = "TIENDA"
             form.btnEnviarRazon.PerformClick()
             scale.Take(7)
-            form.txtBuffetIN.Text = "LISTO"
+            form.txtBufferIn.Text = "LISTO"
             Assert.Equal("Envio de Datos Exitosa", Answered(Sub() form.BarraEnvio.Value = form.BarraEnvio.Maximum))
             Scale.WaitUntil(Function() form.txtRazonSocial.Text = "")
-            Assert.Equal("", form.txtBuffetIN.Text)
+            Assert.Equal("", form.txtBufferIn.Text)
         End Using
     End Sub
 
