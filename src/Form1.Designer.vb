@@ -32,7 +32,7 @@ Partial Class Form1
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.Titulo1 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Button4 = New System.Windows.Forms.Button()
+        Me.btnSalir = New System.Windows.Forms.Button()
         Me.BtnEnviarFecha = New System.Windows.Forms.Button()
         Me.txtAno = New System.Windows.Forms.TextBox()
         Me.txtMes = New System.Windows.Forms.TextBox()
@@ -157,14 +157,14 @@ Partial Class Form1
         Me.Label1.TabIndex = 9
         Me.Label1.Text = "La forma mas practica de administrar la información de tu bascula"
         '
-        'Button4
+        'btnSalir
         '
-        Me.Button4.Location = New System.Drawing.Point(540, 18)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(125, 34)
-        Me.Button4.TabIndex = 13
-        Me.Button4.Text = "SALIR (ESC)"
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.btnSalir.Location = New System.Drawing.Point(540, 18)
+        Me.btnSalir.Name = "btnSalir"
+        Me.btnSalir.Size = New System.Drawing.Size(125, 34)
+        Me.btnSalir.TabIndex = 13
+        Me.btnSalir.Text = "SALIR (ESC)"
+        Me.btnSalir.UseVisualStyleBackColor = True
         '
         'BtnEnviarFecha
         '
@@ -735,7 +735,7 @@ Partial Class Form1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.DarkSlateGray
-        Me.CancelButton = Me.Button4
+        Me.CancelButton = Me.btnSalir
         Me.ClientSize = New System.Drawing.Size(672, 519)
         Me.Controls.Add(Me.Label29)
         Me.Controls.Add(Me.Label28)
@@ -785,7 +785,7 @@ Partial Class Form1
         Me.Controls.Add(Me.txtMes)
         Me.Controls.Add(Me.txtAno)
         Me.Controls.Add(Me.BtnEnviarFecha)
-        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.btnSalir)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Titulo1)
         Me.Controls.Add(Me.PictureBox1)
@@ -810,7 +810,7 @@ Partial Class Form1
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Titulo1 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents btnSalir As System.Windows.Forms.Button
     Friend WithEvents BtnEnviarFecha As System.Windows.Forms.Button
     Friend WithEvents txtAno As System.Windows.Forms.TextBox
     Friend WithEvents txtMes As System.Windows.Forms.TextBox

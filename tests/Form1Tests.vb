@@ -234,7 +234,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub SalirAndEscCloseTheWindow()
         Using clicked As Form1 = Shown(), escaped As Form1 = Shown()
-            clicked.Button4.PerformClick()
+            clicked.btnSalir.PerformClick()
             Assert.True(clicked.IsDisposed)
             Dim escape = Message.Create(escaped.txtRazonSocial.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)
             escaped.txtRazonSocial.PreProcessMessage(escape)
