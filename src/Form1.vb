@@ -212,23 +212,23 @@ Public Class Form1
         tmrProgreso.Start()
         spPuertos.DiscardOutBuffer()
         spPuertos.Write("%")
-        strBufferOut = txtAno.Text.PadLeft(4, "0"c)
+        strBufferOut = txtAno.Text.PadLeft(txtAno.MaxLength, "0"c)
 
         spPuertos.Write(strBufferOut)
 
-        strBufferOut = txtMes.Text.PadLeft(2, "0"c)
+        strBufferOut = txtMes.Text.PadLeft(txtMes.MaxLength, "0"c)
 
         spPuertos.Write(strBufferOut)
 
-        strBufferOut = txtDia.Text.PadLeft(2, "0"c)
+        strBufferOut = txtDia.Text.PadLeft(txtDia.MaxLength, "0"c)
 
         spPuertos.Write(strBufferOut)
 
-        strBufferOut = TXTHORA.Text.PadLeft(2, "0"c)
+        strBufferOut = TXTHORA.Text.PadLeft(TXTHORA.MaxLength, "0"c)
 
         spPuertos.Write(strBufferOut)
 
-        strBufferOut = TXTMINUTO.Text.PadLeft(2, "0"c)
+        strBufferOut = TXTMINUTO.Text.PadLeft(TXTMINUTO.MaxLength, "0"c)
 
         spPuertos.Write(strBufferOut)
 
@@ -242,7 +242,7 @@ Public Class Form1
         spPuertos.DiscardOutBuffer()
         spPuertos.Write("_")
 
-        strBufferOut = txtpluNo.Text.PadLeft(3, "0"c)
+        strBufferOut = txtpluNo.Text.PadLeft(txtpluNo.MaxLength, "0"c)
         spPuertos.Write(strBufferOut)
 
         strBufferOut = txtPluName1.Text
